@@ -236,7 +236,7 @@ Public Class Form1
             FileSave(My.Resources.DevExpress_Charts_v19_2_Core, txtPath.Text & "\DevExpress.Charts.v19.2.Core.dll")
             FileSave(My.Resources.DevExpress_CodeParser_v19_2, txtPath.Text & "\DevExpress.CodeParser.v19.2.dll")
             FileSave(My.Resources.DevExpress_Data_v19_2, txtPath.Text & "\DevExpress.Data.v19.2.dll")
-            FileSave(My.Resources.DevExpress_Data_v19_2, txtPath.Text & "\DevExpress.DataAccess.v19.2.dll")
+            FileSave(My.Resources.DevExpress_DataAccess_v19_2, txtPath.Text & "\DevExpress.DataAccess.v19.2.dll")
             FileSave(My.Resources.DevExpress_DataAccess_v19_2_UI, txtPath.Text & "\DevExpress.DataAccess.v19.2.UI.dll")
             FileSave(My.Resources.DevExpress_Diagram_v19_2_Core, txtPath.Text & "\DevExpress.Diagram.v19.2.Core.dll")
             FileSave(My.Resources.DevExpress_ExpressApp_v19_2, txtPath.Text & "\DevExpress.ExpressApp.v19.2.dll")
