@@ -1,0 +1,109 @@
+''' <summary>
+''' Drives Form1 as the program shows it, on real files in a temporary folder.
+''' </summary>
+Public Class Form1Tests
+
+    Private Shared Function NewFolder() As String
+        Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(folder)
+        Return folder
+    End Function
+
+    <Fact>
+    Public Sub Start_AppendsVersionToTitleAndLeavesPathEmpty()
+        Dim form As New Form1
+        form.Show()
+        Assert.Equal("Skyline Falcon " & Form1.sVersion & " Updater for AutoCAD 2023", form.Text)
+        Assert.Equal("", form.txtPath.Text)
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub StartExtracting_ReplacesOldLibrariesWithBundledOnes()
+        Dim folder As String = NewFolder()
+        File.Copy("/usr/lib/mono/4.5/mscorlib.dll", Path.Combine(folder, "skyline.dll"))
+        Dim oldFiles As String() = {"DevExpress.Data.v15.1.dll", "DevExpress.XtraGrid.v15.1.dll", "DevExpress.Web.v15.1.dll"}
+        For Each name As String In oldFiles
+            File.WriteAllText(Path.Combine(folder, name), "old")
+        Next
+        File.WriteAllText(Path.Combine(folder, "notes.txt"), "keep")
+        Dim form As New Form1
+        form.Show()
+        form.txtPath.Text = folder
+        form.Button1.PerformClick()
+
+        For Each name As String In oldFiles
+            Assert.False(File.Exists(Path.Combine(folder, name)), name)
+        Next
+        Assert.Equal("keep", File.ReadAllText(Path.Combine(folder, "notes.txt")))
+        ' Each placeholder resource holds the name of the file it is written to.
+        Dim written As Integer = 0
+        For Each entry As DictionaryEntry In Global.TellaVan.My.Resources.ResourceManager.GetResourceSet(Globalization.CultureInfo.InvariantCulture, True, True)
+            If TypeOf entry.Value Is Byte() Then
+                Dim bytes As Byte() = entry.Value
+                Assert.Equal(bytes, File.ReadAllBytes(Path.Combine(folder, Text.Encoding.ASCII.GetString(bytes))))
+                written += 1
+            End If
+        Next
+        Assert.Equal(53, written)
+        Assert.Equal(54, Directory.GetFiles(folder).Length)
+        Assert.Equal(53, form.ProgressBar1.Value)
+        Assert.Equal(form.ProgressBar1.Maximum, form.ProgressBar1.Value)
+        Assert.Equal("Completed Successfully!", form.Label1.Text)
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub StartExtracting_OnOldInstall_ShowsMessageAndChangesNothing()
+        Dim folder As String = NewFolder()
+        File.Copy("/usr/lib/mono/2.0-api/mscorlib.dll", Path.Combine(folder, "skyline.dll"))
+        File.WriteAllText(Path.Combine(folder, "DevExpress.Data.v15.1.dll"), "old")
+        Dim before As Byte() = File.ReadAllBytes(Path.Combine(folder, "skyline.dll"))
+        Dim form As New Form1
+        form.Show()
+        form.txtPath.Text = folder
+        form.Button1.PerformClick()
+
+        Assert.False(form.Visible)
+        Dim notice As Message = Application.OpenForms.OfType(Of Message)().Single()
+        Assert.Same(form, notice.Mainform)
+        Assert.Equal(2, Directory.GetFiles(folder).Length)
+        Assert.Equal("old", File.ReadAllText(Path.Combine(folder, "DevExpress.Data.v15.1.dll")))
+        Assert.Equal(before, File.ReadAllBytes(Path.Combine(folder, "skyline.dll")))
+        Assert.Equal(0, form.ProgressBar1.Value)
+        notice.Close()
+        Assert.True(form.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub StartExtracting_WithEmptyPath_ShowsMessageOnly()
+        Dim form As New Form1
+        form.Show()
+        form.txtPath.Text = ""
+        Dim shown As String = Nothing
+        Dim closer As New Timer With {.Interval = 200}
+        AddHandler closer.Tick, Sub()
+                                    Dim box As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Text = "Could not extract files")
+                                    If box IsNot Nothing Then
+                                        shown = box.Text
+                                        closer.Stop()
+                                        box.Close()
+                                    End If
+                                End Sub
+        closer.Start()
+        form.Button1.PerformClick()
+
+        Assert.Equal("Could not extract files", shown)
+        Assert.Equal(0, form.ProgressBar1.Value)
+        Assert.Equal("Click ""Start Extracting"" to begin.", form.Label1.Text)
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Close_ClosesForm1()
+        Dim form As New Form1
+        form.Show()
+        form.Button2.PerformClick()
+        Assert.True(form.IsDisposed)
+    End Sub
+End Class
