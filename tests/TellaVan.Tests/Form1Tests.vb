@@ -100,6 +100,33 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub DownloadLink_OpensUrlInBrowserAndClosesBothForms()
+        Dim folder As String = NewFolder()
+        Dim browser As String = Path.Combine(folder, "browser")
+        Dim record As String = Path.Combine(folder, "url.txt")
+        File.WriteAllText(browser, "#!/bin/sh" & vbLf & "printf %s ""$1"" > " & record & ".part && mv " & record & ".part " & record & vbLf)
+        Diagnostics.Process.Start("chmod", "+x " & browser).WaitForExit()
+        Environment.SetEnvironmentVariable("BROWSER", browser)
+        Dim form As New Form1
+        form.Show()
+        Dim notice As New Message
+        notice.Mainform = form
+        form.Hide()
+        notice.Show()
+        Dim click As New LinkLabelLinkClickedEventArgs(notice.linkSupport.Links(0))
+        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(notice.linkSupport, {click})
+
+        Assert.True(notice.IsDisposed)
+        Assert.True(form.IsDisposed)
+        Dim waited As Integer = 0
+        While Not File.Exists(record) AndAlso waited < 5000
+            Threading.Thread.Sleep(100)
+            waited += 100
+        End While
+        Assert.Equal("https://downloads.example/skyline/Skyline_4_1_0_6_2011.zip", File.ReadAllText(record))
+    End Sub
+
+    <Fact>
     Public Sub Close_ClosesForm1()
         Dim form As New Form1
         form.Show()
