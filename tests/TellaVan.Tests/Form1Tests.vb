@@ -9,6 +9,15 @@ Public Class Form1Tests
         Return folder
     End Function
 
+    ''' <summary>Shows a Form1, puts folder in its path box and clicks Start Extracting.</summary>
+    Private Shared Function StartExtracting(folder As String) As Form1
+        Dim form As New Form1
+        form.Show()
+        form.txtPath.Text = folder
+        form.Button1.PerformClick()
+        Return form
+    End Function
+
     <Fact>
     Public Sub Start_AppendsVersionToTitleAndLeavesPathEmpty()
         Dim form As New Form1
@@ -27,10 +36,7 @@ Public Class Form1Tests
             File.WriteAllText(Path.Combine(folder, name), "old")
         Next
         File.WriteAllText(Path.Combine(folder, "notes.txt"), "keep")
-        Dim form As New Form1
-        form.Show()
-        form.txtPath.Text = folder
-        form.Button1.PerformClick()
+        Dim form As Form1 = StartExtracting(folder)
 
         For Each name As String In oldFiles
             Assert.False(File.Exists(Path.Combine(folder, name)), name)
@@ -59,10 +65,7 @@ Public Class Form1Tests
         File.Copy("/usr/lib/mono/2.0-api/mscorlib.dll", Path.Combine(folder, "skyline.dll"))
         File.WriteAllText(Path.Combine(folder, "DevExpress.Data.v15.1.dll"), "old")
         Dim before As Byte() = File.ReadAllBytes(Path.Combine(folder, "skyline.dll"))
-        Dim form As New Form1
-        form.Show()
-        form.txtPath.Text = folder
-        form.Button1.PerformClick()
+        Dim form As Form1 = StartExtracting(folder)
 
         Assert.False(form.Visible)
         Dim notice As Message = Application.OpenForms.OfType(Of Message)().Single()
@@ -77,9 +80,6 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub StartExtracting_WithEmptyPath_ShowsMessageOnly()
-        Dim form As New Form1
-        form.Show()
-        form.txtPath.Text = ""
         Dim shown As String = Nothing
         Dim closer As New Timer With {.Interval = 200}
         AddHandler closer.Tick, Sub()
@@ -91,7 +91,7 @@ Public Class Form1Tests
                                     End If
                                 End Sub
         closer.Start()
-        form.Button1.PerformClick()
+        Dim form As Form1 = StartExtracting("")
 
         Assert.Equal("Could not extract files", shown)
         Assert.Equal(0, form.ProgressBar1.Value)
