@@ -214,6 +214,7 @@ Public Class Form1
             ' The label changes only once, before the first write. Per-file progress is shown by
             ' the bar alone.
             Label1.Text = "Extracting Files..."
+            Button1.Enabled = False
 
 
             ' This overwrites the skyline.dll whose version was read above. A later run will
@@ -284,6 +285,10 @@ Public Class Form1
                 MessageBox.Show(String.Format("You must be running this update program as an administrator!{0}{0}Files not extracted.", vbCrLf), "Could not extract files", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 End
             End If
+            MessageBox.Show(String.Format("{0}{1}{1}Files not extracted.", ex.Message, vbCrLf), "Could not extract files", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Label1.Text = "Files not extracted."
+            Button1.Enabled = True
+            Exit Sub
         End Try
 
         ' Maximum is never set elsewhere, so it keeps the ProgressBar default of 100 while files
@@ -292,6 +297,7 @@ Public Class Form1
         ' default and make the increment throw.
         ProgressBar1.Maximum = ProgressBar1.Value
         Label1.Text = "Completed Successfully!"
+        Button1.Enabled = True
     End Sub
 
     ''' <summary>
@@ -301,18 +307,18 @@ Public Class Form1
     Public Sub FileSave(sender As Byte(), FileName As String)
         ' FileMode.Create truncates an existing file or makes a new one. The folder itself must
         ' already exist, because nothing here creates it.
-        Dim Reader As New IO.FileStream(FileName, FileMode.Create)
-        Dim MyBinaryWriter As New BinaryWriter(Reader)
-        MyBinaryWriter.Write(sender)
-        MyBinaryWriter.Close()
-        Reader.Close()
+        Using Reader As New IO.FileStream(FileName, FileMode.Create)
+            Dim MyBinaryWriter As New BinaryWriter(Reader)
+            MyBinaryWriter.Write(sender)
+            MyBinaryWriter.Close()
+        End Using
         ' Each written file advances the bar by exactly one step, so the bar's position counts
         ' completed files.
         Me.ProgressBar1.Value += 1
 
         ' All the work runs on the UI thread. Pumping messages here lets the label and progress
-        ' bar repaint between files. It also lets other button clicks be handled while writing is
-        ' still in progress.
+        ' bar repaint between files. Start Extracting is disabled meanwhile, so it can't start a
+        ' second run.
         Application.DoEvents()
     End Sub
 

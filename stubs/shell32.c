@@ -9,8 +9,8 @@
 
 extern char **environ;
 
-int64_t ShellExecuteA(int64_t hWnd, const char *lpOperation, const char *lpFile,
-                      const char *lpParameters, const char *lpDirectory, int64_t nShowCmd)
+intptr_t ShellExecuteA(intptr_t hWnd, const char *lpOperation, const char *lpFile,
+                       const char *lpParameters, const char *lpDirectory, int nShowCmd)
 {
     const char *browser = getenv("BROWSER");
     char *argv[] = {(char *)(browser && *browser ? browser : "xdg-open"), (char *)lpFile, NULL};

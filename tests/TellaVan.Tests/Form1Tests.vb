@@ -18,6 +18,22 @@ Public Class Form1Tests
         Return form
     End Function
 
+    ''' <summary>Closes the next "Could not extract files" box once it shows; the result gives its caption.</summary>
+    Private Shared Function CloseMessageBox() As Func(Of String)
+        Dim shown As String = Nothing
+        Dim closer As New Timer With {.Interval = 200}
+        AddHandler closer.Tick, Sub()
+                                    Dim box As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Text = "Could not extract files")
+                                    If box IsNot Nothing Then
+                                        shown = box.Text
+                                        closer.Stop()
+                                        box.Close()
+                                    End If
+                                End Sub
+        closer.Start()
+        Return Function() shown
+    End Function
+
     <Fact>
     Public Sub Start_AppendsVersionToTitleAndLeavesPathEmpty()
         Dim form As New Form1
@@ -30,13 +46,20 @@ Public Class Form1Tests
     <Fact>
     Public Sub StartExtracting_ReplacesOldLibrariesWithBundledOnes()
         Dim folder As String = NewFolder()
-        File.Copy("/usr/lib/mono/4.5/mscorlib.dll", Path.Combine(folder, "skyline.dll"))
+        File.WriteAllText(Path.Combine(folder, "skyline.dll"), "no version")
         Dim oldFiles As String() = {"DevExpress.Data.v15.1.dll", "DevExpress.XtraGrid.v15.1.dll", "DevExpress.Web.v15.1.dll"}
         For Each name As String In oldFiles
             File.WriteAllText(Path.Combine(folder, name), "old")
         Next
         File.WriteAllText(Path.Combine(folder, "notes.txt"), "keep")
+        ' A skyline.dll without a version stops the run with a message, and a later run still writes every file.
+        Dim shown As Func(Of String) = CloseMessageBox()
         Dim form As Form1 = StartExtracting(folder)
+        Assert.Equal("Could not extract files", shown())
+        Assert.Equal("Files not extracted.", form.Label1.Text)
+        Assert.Equal(5, Directory.GetFiles(folder).Length)
+        File.Copy("/usr/lib/mono/4.5/mscorlib.dll", Path.Combine(folder, "skyline.dll"), True)
+        form.Button1.PerformClick()
 
         For Each name As String In oldFiles
             Assert.False(File.Exists(Path.Combine(folder, name)), name)
@@ -80,20 +103,10 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub StartExtracting_WithEmptyPath_ShowsMessageOnly()
-        Dim shown As String = Nothing
-        Dim closer As New Timer With {.Interval = 200}
-        AddHandler closer.Tick, Sub()
-                                    Dim box As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Text = "Could not extract files")
-                                    If box IsNot Nothing Then
-                                        shown = box.Text
-                                        closer.Stop()
-                                        box.Close()
-                                    End If
-                                End Sub
-        closer.Start()
+        Dim shown As Func(Of String) = CloseMessageBox()
         Dim form As Form1 = StartExtracting("")
 
-        Assert.Equal("Could not extract files", shown)
+        Assert.Equal("Could not extract files", shown())
         Assert.Equal(0, form.ProgressBar1.Value)
         Assert.Equal("Click ""Start Extracting"" to begin.", form.Label1.Text)
         form.Close()
