@@ -65,14 +65,11 @@ Public Class Form1Tests
             Assert.False(File.Exists(Path.Combine(folder, name)), name)
         Next
         Assert.Equal("keep", File.ReadAllText(Path.Combine(folder, "notes.txt")))
-        ' Each placeholder resource holds the name of the file it is written to.
+        ' Each written file holds the bundled file of the same name.
         Dim written As Integer = 0
-        For Each entry As DictionaryEntry In Global.TellaVan.My.Resources.ResourceManager.GetResourceSet(Globalization.CultureInfo.InvariantCulture, True, True)
-            If TypeOf entry.Value Is Byte() Then
-                Dim bytes As Byte() = entry.Value
-                Assert.Equal(bytes, File.ReadAllBytes(Path.Combine(folder, Text.Encoding.ASCII.GetString(bytes))))
-                written += 1
-            End If
+        For Each bundled As String In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../src/Resources"), "*.dll")
+            Assert.Equal(File.ReadAllBytes(bundled), File.ReadAllBytes(Path.Combine(folder, Path.GetFileName(bundled))))
+            written += 1
         Next
         Assert.Equal(53, written)
         Assert.Equal(54, Directory.GetFiles(folder).Length)
