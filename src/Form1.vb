@@ -22,14 +22,14 @@ Public Class Form1
             ' Only an empty box is rejected. A path of spaces or one that does not exist gets past
             ' this check.
             If txtPath.Text = String.Empty Then
-                MessageBox.Show(String.Format("Please specify application path!", vbCrLf), "Could not extract files", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                MessageBox.Show("Please specify application path!", "Could not extract files", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Exit Sub
             End If
 
             '----------check for latest---------
             If File.Exists(txtPath.Text + "\skyline.dll") Then
                 Dim info As FileVersionInfo = FileVersionInfo.GetVersionInfo(txtPath.Text + "\skyline.dll")
-                If CInt((FileVersionInfo.GetVersionInfo(txtPath.Text + "\skyline.dll").FileVersion.Split(New Char() {"."c})(0))) < 4 Then
+                If CInt(info.FileVersion.Split("."c)(0)) < 4 Then
                     Dim FM As New Message
                     FM.Mainform = Me
                     ' The form is hidden rather than closed, so it still exists and stays
