@@ -301,15 +301,15 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Writes the whole byte array to FileName, replacing any file already there, then advances the
+    ''' Writes the whole of Content to FileName, replacing any file already there, then advances the
     ''' progress bar by one.
     ''' </summary>
-    Public Sub FileSave(sender As Byte(), FileName As String)
+    Public Sub FileSave(Content As Byte(), FileName As String)
         ' FileMode.Create truncates an existing file or makes a new one. The folder itself must
         ' already exist, because nothing here creates it.
-        Using Reader As New IO.FileStream(FileName, FileMode.Create)
-            Dim MyBinaryWriter As New BinaryWriter(Reader)
-            MyBinaryWriter.Write(sender)
+        Using Output As New IO.FileStream(FileName, FileMode.Create)
+            Dim MyBinaryWriter As New BinaryWriter(Output)
+            MyBinaryWriter.Write(Content)
             MyBinaryWriter.Close()
         End Using
         ' Each written file advances the bar by exactly one step, so the bar's position counts
