@@ -8,14 +8,11 @@ Public Class Message
     ' external form:
 
     Private Sub linkSupport_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles linkSupport.LinkClicked
-        Dim lResult As Long
-        Dim hWnd As Long
         Dim strUrl As String
 
         strUrl = "https://downloads.example/skyline/Skyline_4_1_0_6_2011.zip"
-        hWnd = Me.Handle
         ' The Open verb hands the link to the default browser.
-        lResult = ShellExecute(hWnd, "Open", strUrl, 0, 0, 3)
+        ShellExecute(Me.Handle, "Open", strUrl, 0, 0, 3)
 
         ' This raises FormClosed, which closes Mainform as well.
         Me.Close()
