@@ -1,11 +1,10 @@
 Public Class Message
     Public Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hWnd As IntPtr, ByVal lpOperation As String, ByVal lpFile As String, ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As IntPtr
 
-    Public Mainform As Object
-
     ' Set by some external form that instantiates
     ' this form. This variable will point to that
     ' external form:
+    Public Mainform As Object
 
     Private Sub linkSupport_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles linkSupport.LinkClicked
         Dim strUrl As String
